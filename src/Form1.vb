@@ -1,0 +1,121 @@
+Public Class Form1
+
+    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+
+        ' Both timers tick every 20 ms, so the count and title follow typing almost at once.
+        Timer1.Enabled = True
+        Timer1.Interval = 20
+
+        Timer2.Enabled = True
+        Timer2.Interval = 20
+
+    End Sub
+
+    Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
+        ' Count returns the number of characters, including line breaks, and is converted to text
+        ' implicitly.
+        Label1.Text = RichTextBox1.Text.Count
+        
+    End Sub
+
+    Private Sub AboutToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AboutToolStripMenuItem.Click
+        MsgBox("Batch file compiler V 1.0" & vbCrLf & "http://forum.example/", MsgBoxStyle.Information)
+    End Sub
+
+    Private Sub BuildBATToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BuildBATToolStripMenuItem.Click
+        If (Not System.IO.Directory.Exists(Application.StartupPath & "/Build/")) Then
+            System.IO.Directory.CreateDirectory(Application.StartupPath & "/Build/")
+        End If
+
+        Dim fileName As String = ToolStripTextBox1.Text
+        ' For the name "test" this gives StartupPath & "/Build/test.bat"; an empty name gives
+        ' "/Build/.bat".
+        Dim path As String = Application.StartupPath & "/Build/" & fileName & ".bat"
+        ' StreamWriter(path) overwrites any existing file of that name without asking.
+        Dim sw As New IO.StreamWriter(path)
+        sw.Write(RichTextBox1.Text)
+        sw.Flush()
+        sw.Close()
+        RichTextBox2.Text = "Console:" & vbCrLf & vbCrLf & "---   Build Started:  " & fileName & ".bat   ---" & vbCrLf & "Build Complete! File saved to:   " & path
+
+    End Sub
+
+    Sub ToolStripButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton1.Click
+        If (Not System.IO.Directory.Exists(Application.StartupPath & "/Debug/")) Then
+            System.IO.Directory.CreateDirectory(Application.StartupPath & "/Debug/")
+        End If
+
+        Dim fileName As String = ToolStripTextBox1.Text
+        Dim path As String = Application.StartupPath & "/Debug/" & fileName & ".bat"
+        ' The writer must be closed before Process.Start below, so the shell reads the complete
+        ' script rather than a partly written file.
+        Dim sw As New IO.StreamWriter(path)
+        sw.Write(RichTextBox1.Text)
+        sw.Flush()
+        sw.Close()
+        RichTextBox2.Text = "Console:" & vbCrLf & vbCrLf & "---   Debugging Started: FileName.bat   ---"
+
+        ' Opens the .bat through the shell, which runs it in a new command window.
+        Process.Start(Application.StartupPath & "/Debug/" & fileName & ".bat")
+    End Sub
+
+    Private Sub SaveToTXTToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveToTXTToolStripMenuItem.Click
+        If (Not System.IO.Directory.Exists(Application.StartupPath & "/TXT/")) Then
+            System.IO.Directory.CreateDirectory(Application.StartupPath & "/TXT/")
+        End If
+
+        Dim fileName As String = ToolStripTextBox1.Text
+        Dim path As String = Application.StartupPath & "/TXT/" & fileName & ".txt"
+        Dim sw As New IO.StreamWriter(path)
+        sw.Write(RichTextBox1.Text)
+        sw.Flush()
+        sw.Close()
+        RichTextBox2.Text = "Console:" & vbCrLf & vbCrLf & "---   Saving to TXT..:  " & fileName & ".txt   ---" & vbCrLf & " File saved to:   " & path
+    End Sub
+
+    Private Sub Timer2_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer2.Tick
+        Dim fileName As String = ToolStripTextBox1.Text
+        ' The title always shows ".bat", whichever format is saved next.
+        Me.Text = "## Bat File Compiler V 1.0 ##    " & fileName & ".bat"
+
+    End Sub
+
+    Private Sub ToolStripButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton2.Click
+        RichTextBox2.Text = "Console:" & vbCrLf & vbCrLf & "---   Debugging Stopped: FileName.bat   ---"
+        ' Matches by process name only, so every running process named cmd is killed, not just the
+        ' shell started by Debug.
+        Dim running_process As Process() = Process.GetProcessesByName("cmd")
+        For Each proc As Process In running_process
+            proc.Kill()
+        Next
+
+
+    End Sub
+
+    Private Sub SaveToNFOToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveToNFOToolStripMenuItem.Click
+        If (Not System.IO.Directory.Exists(Application.StartupPath & "/NFO/")) Then
+            System.IO.Directory.CreateDirectory(Application.StartupPath & "/NFO/")
+        End If
+
+        Dim fileName As String = ToolStripTextBox1.Text
+        Dim path As String = Application.StartupPath & "/NFO/" & fileName & ".NFO"
+        Dim sw As New IO.StreamWriter(path)
+        sw.Write(RichTextBox1.Text)
+        sw.Flush()
+        sw.Close()
+        RichTextBox2.Text = "Console:" & vbCrLf & vbCrLf & "---   Saving to NFO..:  " & fileName & ".nfo   ---" & vbCrLf & " File saved to:   " & path
+
+    End Sub
+
+    ''' <summary>
+    ''' End stops the program at once, without raising the forms' closing events.
+    ''' </summary>
+    Private Sub CloseToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloseToolStripMenuItem.Click
+        End
+    End Sub
+
+    Private Sub ToolStripButton3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton3.Click
+        ' Shows the default instance of Form2, so repeated clicks reuse one window.
+        Form2.Show()
+    End Sub
+End Class
