@@ -9,6 +9,9 @@ Public Class Form1
         Timer2.Enabled = True
         Timer2.Interval = 20
 
+        ' Mono lays out a ToolStripTextBox as wide as its text; keep the designer's width.
+        ToolStripTextBox1.TextBox.MinimumSize = New Size(200, 0)
+
     End Sub
 
     Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick

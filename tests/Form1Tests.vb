@@ -1,0 +1,46 @@
+' Drives a real Form1 as its user does: the script and the file name typed, then a menu item clicked.
+' The tests of one class run one after another, so the forms never meet.
+Public Class Form1Tests
+
+    Private Function Saved(name As String, pick As Func(Of Form1, ToolStripItem), relativePath As String) As String
+        Using form As New Form1()
+            form.RichTextBox1.Text = "@echo off" & vbLf & "echo " & name
+            form.ToolStripTextBox1.Text = name
+            pick(form).PerformClick()
+            Dim path As String = Application.StartupPath & relativePath
+            Assert.Equal(form.RichTextBox1.Text, File.ReadAllText(path))
+            Assert.Contains(path, form.RichTextBox2.Text)
+            Return form.RichTextBox2.Text
+        End Using
+    End Function
+
+    <Fact>
+    Public Sub BuildBatWritesBuildFolder()
+        Assert.Contains("Build Complete!", Saved("built", Function(f) f.BuildBATToolStripMenuItem, "/Build/built.bat"))
+    End Sub
+
+    <Fact>
+    Public Sub SaveToTxtWritesTxtFolder()
+        Assert.Contains("Saving to TXT", Saved("notes", Function(f) f.SaveToTXTToolStripMenuItem, "/TXT/notes.txt"))
+    End Sub
+
+    <Fact>
+    Public Sub SaveToNfoWritesNfoFolder()
+        Assert.Contains("Saving to NFO", Saved("info", Function(f) f.SaveToNFOToolStripMenuItem, "/NFO/info.NFO"))
+    End Sub
+
+    <Fact>
+    Public Sub ShownFormCountsCharactersAndTitlesFileName()
+        Using form As New Form1()
+            form.Show()
+            form.RichTextBox1.Text = "echo 12345"
+            form.ToolStripTextBox1.Text = "hello"
+            Dim until As Date = Now.AddSeconds(5)
+            While (form.Label1.Text <> "10" OrElse Not form.Text.EndsWith("hello.bat")) AndAlso Now < until
+                Application.DoEvents()
+            End While
+            Assert.Equal("10", form.Label1.Text)
+            Assert.EndsWith("hello.bat", form.Text)
+        End Using
+    End Sub
+End Class
