@@ -43,4 +43,16 @@ Public Class Form1Tests
             Assert.EndsWith("hello.bat", form.Text)
         End Using
     End Sub
+
+    <Fact>
+    Public Sub MsDosCommandsShowsOneListWindow()
+        Using form As New Form1()
+            form.ToolStripButton3.PerformClick()
+            Dim list As Form = Application.OpenForms.OfType(Of Form2)().Single()
+            Assert.Contains("ECHO", list.Controls(0).Text)
+            form.ToolStripButton3.PerformClick()
+            Assert.Same(list, Application.OpenForms.OfType(Of Form2)().Single())
+            list.Close()
+        End Using
+    End Sub
 End Class
