@@ -58,8 +58,8 @@ Public Class Form1
         sw.Close()
         RichTextBox2.Text = "Console:" & vbCrLf & vbCrLf & "---   Debugging Started: FileName.bat   ---"
 
-        ' Opens the .bat through the shell, which runs it in a new command window.
-        Process.Start(Application.StartupPath & "/Debug/" & fileName & ".bat")
+        ' Starts the command processor on the .bat, as its file association does on Windows.
+        Process.Start("cmd", "/c """ & path & """")
     End Sub
 
     Private Sub SaveToTXTToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveToTXTToolStripMenuItem.Click

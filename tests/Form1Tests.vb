@@ -55,4 +55,23 @@ Public Class Form1Tests
             list.Close()
         End Using
     End Sub
+
+    <Fact>
+    Public Sub DebugRunsCmdAndStopDebuggingEndsIt()
+        Using form As New Form1()
+            form.RichTextBox1.Text = "echo debugged"
+            form.ToolStripTextBox1.Text = "debugged"
+            form.ToolStripButton1.PerformClick()
+            Assert.Equal("echo debugged", File.ReadAllText(Application.StartupPath & "/Debug/debugged.bat"))
+            Assert.Contains("Debugging Started", form.RichTextBox2.Text)
+            Assert.NotEmpty(Process.GetProcessesByName("cmd"))
+            form.ToolStripButton2.PerformClick()
+            Dim until As Date = Now.AddSeconds(5)
+            While Process.GetProcessesByName("cmd").Length > 0 AndAlso Now < until
+                Threading.Thread.Sleep(50)
+            End While
+            Assert.Empty(Process.GetProcessesByName("cmd"))
+            Assert.Contains("Debugging Stopped", form.RichTextBox2.Text)
+        End Using
+    End Sub
 End Class
