@@ -1,4 +1,4 @@
-' Drives a real Form1 as its user does: the script and the file name typed, then a menu item clicked.
+' Drives a real Form1 as its user does: the script and the file name typed, then a menu item or button clicked.
 ' The tests of one class run one after another, so the forms never meet.
 Public Class Form1Tests
 
