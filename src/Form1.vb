@@ -1,5 +1,8 @@
 Public Class Form1
 
+    ' The command processors started by Debug, which Stop Debugging ends.
+    Private debugProcesses As New List(Of Process)
+
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         ' Both timers tick every 20 ms, so the count and title follow typing almost at once.
@@ -31,6 +34,7 @@ Public Class Form1
         End If
 
         Dim fileName As String = ToolStripTextBox1.Text
+        If Not IsValidFileName(fileName) Then Exit Sub
         ' For the name "test" this gives StartupPath & "/Build/test.bat"; an empty name gives
         ' "/Build/.bat".
         Dim path As String = Application.StartupPath & "/Build/" & fileName & ".bat"
@@ -49,6 +53,7 @@ Public Class Form1
         End If
 
         Dim fileName As String = ToolStripTextBox1.Text
+        If Not IsValidFileName(fileName) Then Exit Sub
         Dim path As String = Application.StartupPath & "/Debug/" & fileName & ".bat"
         ' The writer must be closed before Process.Start below, so the shell reads the complete
         ' script rather than a partly written file.
@@ -59,7 +64,7 @@ Public Class Form1
         RichTextBox2.Text = "Console:" & vbCrLf & vbCrLf & "---   Debugging Started: FileName.bat   ---"
 
         ' Starts the command processor on the .bat, as its file association does on Windows.
-        Process.Start("cmd", "/c """ & path & """")
+        debugProcesses.Add(Process.Start("cmd", "/c """ & path & """"))
     End Sub
 
     Private Sub SaveToTXTToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveToTXTToolStripMenuItem.Click
@@ -68,6 +73,7 @@ Public Class Form1
         End If
 
         Dim fileName As String = ToolStripTextBox1.Text
+        If Not IsValidFileName(fileName) Then Exit Sub
         Dim path As String = Application.StartupPath & "/TXT/" & fileName & ".txt"
         Dim sw As New IO.StreamWriter(path)
         sw.Write(RichTextBox1.Text)
@@ -75,6 +81,13 @@ Public Class Form1
         sw.Close()
         RichTextBox2.Text = "Console:" & vbCrLf & vbCrLf & "---   Saving to TXT..:  " & fileName & ".txt   ---" & vbCrLf & " File saved to:   " & path
     End Sub
+
+    ' A name holding a character that file names may not hold is refused in the console, before a writer opens.
+    Private Function IsValidFileName(ByVal fileName As String) As Boolean
+        If fileName.IndexOfAny(IO.Path.GetInvalidFileNameChars()) < 0 Then Return True
+        RichTextBox2.Text = "Console:" & vbCrLf & vbCrLf & "---   Invalid file name:  " & fileName & "   ---"
+        Return False
+    End Function
 
     Private Sub Timer2_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer2.Tick
         Dim fileName As String = ToolStripTextBox1.Text
@@ -85,11 +98,11 @@ Public Class Form1
 
     Private Sub ToolStripButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton2.Click
         RichTextBox2.Text = "Console:" & vbCrLf & vbCrLf & "---   Debugging Stopped: FileName.bat   ---"
-        ' Matches by process name only, so every running process named cmd is killed, not just the
-        ' shell started by Debug.
-        Dim running_process As Process() = Process.GetProcessesByName("cmd")
+        ' Ends only the shells started by Debug, not the user's other command windows.
+        Dim running_process As Process() = debugProcesses.ToArray()
+        debugProcesses.Clear()
         For Each proc As Process In running_process
-            proc.Kill()
+            If Not proc.HasExited Then proc.Kill()
         Next
 
 
@@ -101,6 +114,7 @@ Public Class Form1
         End If
 
         Dim fileName As String = ToolStripTextBox1.Text
+        If Not IsValidFileName(fileName) Then Exit Sub
         Dim path As String = Application.StartupPath & "/NFO/" & fileName & ".NFO"
         Dim sw As New IO.StreamWriter(path)
         sw.Write(RichTextBox1.Text)

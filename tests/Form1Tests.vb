@@ -30,6 +30,18 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
+    Public Sub NameHoldingSlashIsRefusedByEveryWriter()
+        Using form As New Form1()
+            form.ToolStripTextBox1.Text = "a/b"
+            For Each item As ToolStripItem In {form.BuildBATToolStripMenuItem, form.SaveToTXTToolStripMenuItem, form.SaveToNFOToolStripMenuItem, form.ToolStripButton1}
+                form.RichTextBox2.Text = ""
+                item.PerformClick()
+                Assert.Contains("Invalid file name:  a/b", form.RichTextBox2.Text)
+            Next
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub ShownFormCountsCharactersAndTitlesFileName()
         Using form As New Form1()
             form.Show()
@@ -65,12 +77,15 @@ Public Class Form1Tests
             Assert.Equal("echo debugged", File.ReadAllText(Application.StartupPath & "/Debug/debugged.bat"))
             Assert.Contains("Debugging Started", form.RichTextBox2.Text)
             Assert.NotEmpty(Process.GetProcessesByName("cmd"))
+            ' A command window the user opened apart from Debug outlives Stop Debugging.
+            Dim other As Process = Process.Start("cmd", "/c """ & Application.StartupPath & "/Debug/debugged.bat""")
             form.ToolStripButton2.PerformClick()
             Dim until As Date = Now.AddSeconds(5)
-            While Process.GetProcessesByName("cmd").Length > 0 AndAlso Now < until
+            While Process.GetProcessesByName("cmd").Length > 1 AndAlso Now < until
                 Threading.Thread.Sleep(50)
             End While
-            Assert.Empty(Process.GetProcessesByName("cmd"))
+            Assert.Equal({other.Id}, Process.GetProcessesByName("cmd").Select(Function(p) p.Id))
+            other.Kill()
             Assert.Contains("Debugging Stopped", form.RichTextBox2.Text)
         End Using
     End Sub
