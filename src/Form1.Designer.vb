@@ -30,11 +30,11 @@ Partial Class Form1
         Me.ToolStripSeparator1 = New System.Windows.Forms.ToolStripSeparator()
         Me.ToolStripSplitButton1 = New System.Windows.Forms.ToolStripSplitButton()
         Me.AboutToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.DToolStripMenuItem = New System.Windows.Forms.ToolStripSeparator()
+        Me.ToolStripSeparator5 = New System.Windows.Forms.ToolStripSeparator()
         Me.CloseToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripSplitButton2 = New System.Windows.Forms.ToolStripSplitButton()
         Me.BuildBATToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.LolToolStripMenuItem = New System.Windows.Forms.ToolStripSeparator()
+        Me.ToolStripSeparator6 = New System.Windows.Forms.ToolStripSeparator()
         Me.SaveToTXTToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.SaveToNFOToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.Label1 = New System.Windows.Forms.ToolStripLabel()
@@ -89,7 +89,7 @@ Partial Class Form1
         'ToolStripSplitButton1
         '
         Me.ToolStripSplitButton1.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
-        Me.ToolStripSplitButton1.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.AboutToolStripMenuItem, Me.DToolStripMenuItem, Me.CloseToolStripMenuItem})
+        Me.ToolStripSplitButton1.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.AboutToolStripMenuItem, Me.ToolStripSeparator5, Me.CloseToolStripMenuItem})
         Me.ToolStripSplitButton1.Image = CType(resources.GetObject("ToolStripSplitButton1.Image"), System.Drawing.Image)
         Me.ToolStripSplitButton1.ImageTransparentColor = System.Drawing.Color.Magenta
         Me.ToolStripSplitButton1.Name = "ToolStripSplitButton1"
@@ -102,10 +102,10 @@ Partial Class Form1
         Me.AboutToolStripMenuItem.Size = New System.Drawing.Size(107, 22)
         Me.AboutToolStripMenuItem.Text = "About"
         '
-        'DToolStripMenuItem
+        'ToolStripSeparator5
         '
-        Me.DToolStripMenuItem.Name = "DToolStripMenuItem"
-        Me.DToolStripMenuItem.Size = New System.Drawing.Size(104, 6)
+        Me.ToolStripSeparator5.Name = "ToolStripSeparator5"
+        Me.ToolStripSeparator5.Size = New System.Drawing.Size(104, 6)
         '
         'CloseToolStripMenuItem
         '
@@ -116,7 +116,7 @@ Partial Class Form1
         'ToolStripSplitButton2
         '
         Me.ToolStripSplitButton2.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
-        Me.ToolStripSplitButton2.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.BuildBATToolStripMenuItem, Me.LolToolStripMenuItem, Me.SaveToTXTToolStripMenuItem, Me.SaveToNFOToolStripMenuItem})
+        Me.ToolStripSplitButton2.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.BuildBATToolStripMenuItem, Me.ToolStripSeparator6, Me.SaveToTXTToolStripMenuItem, Me.SaveToNFOToolStripMenuItem})
         Me.ToolStripSplitButton2.Image = CType(resources.GetObject("ToolStripSplitButton2.Image"), System.Drawing.Image)
         Me.ToolStripSplitButton2.ImageTransparentColor = System.Drawing.Color.Magenta
         Me.ToolStripSplitButton2.Name = "ToolStripSplitButton2"
@@ -129,10 +129,10 @@ Partial Class Form1
         Me.BuildBATToolStripMenuItem.Size = New System.Drawing.Size(142, 22)
         Me.BuildBATToolStripMenuItem.Text = "Build .BAT"
         '
-        'LolToolStripMenuItem
+        'ToolStripSeparator6
         '
-        Me.LolToolStripMenuItem.Name = "LolToolStripMenuItem"
-        Me.LolToolStripMenuItem.Size = New System.Drawing.Size(139, 6)
+        Me.ToolStripSeparator6.Name = "ToolStripSeparator6"
+        Me.ToolStripSeparator6.Size = New System.Drawing.Size(139, 6)
         '
         'SaveToTXTToolStripMenuItem
         '
@@ -251,11 +251,11 @@ Partial Class Form1
     Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents ToolStripSplitButton1 As System.Windows.Forms.ToolStripSplitButton
     Friend WithEvents AboutToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents DToolStripMenuItem As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator5 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents CloseToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripSplitButton2 As System.Windows.Forms.ToolStripSplitButton
     Friend WithEvents BuildBATToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents LolToolStripMenuItem As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator6 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents SaveToTXTToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents SaveToNFOToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents RichTextBox2 As System.Windows.Forms.RichTextBox
