@@ -99,9 +99,9 @@ Public Class Form1
     Private Sub ToolStripButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton2.Click
         RichTextBox2.Text = "Console:" & vbCrLf & vbCrLf & "---   Debugging Stopped: FileName.bat   ---"
         ' Ends only the shells started by Debug, not the user's other command windows.
-        Dim running_process As Process() = debugProcesses.ToArray()
+        Dim runningProcesses As Process() = debugProcesses.ToArray()
         debugProcesses.Clear()
-        For Each proc As Process In running_process
+        For Each proc As Process In runningProcesses
             If Not proc.HasExited Then proc.Kill()
         Next
 
