@@ -90,9 +90,8 @@ Public Class Form1
     End Function
 
     Private Sub Timer2_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer2.Tick
-        Dim fileName As String = ToolStripTextBox1.Text
         ' The title always shows ".bat", whichever format is saved next.
-        Me.Text = "## Bat File Compiler V 1.0 ##    " & fileName & ".bat"
+        Me.Text = "## Bat File Compiler V 1.0 ##    " & ToolStripTextBox1.Text & ".bat"
 
     End Sub
 
